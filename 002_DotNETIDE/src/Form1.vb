@@ -260,7 +260,7 @@ Public Class Form1
 
         ' This is reached only when no exception occurred, even if the compiler reported errors.
         ' An exception leaves the run command unchanged.
-        Me.TextBoxRunCmd.Text = GetSourceFile(TextBoxSource.Text) + ".exe "
+        Me.TextBoxRunCmd.Text = GetSourceFile(TextBoxSource.Text) + ".exe"
     End Sub
 
     Private Sub ButtonRun_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRun.Click
