@@ -152,6 +152,13 @@ Public Class IdeTests
     End Sub
 
     <Fact>
+    Public Sub TheLinkOpensInTheBrowser()
+        Dim f = Started()
+        Dim click = GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        click.Invoke(f.LinkLabel1, {New LinkLabelLinkClickedEventArgs(f.LinkLabel1.Links(0))})
+    End Sub
+
+    <Fact>
     Public Sub NumbersAreRightAlignedInFourColumns()
         Dim f As New DotNET_IDE.Form1
         Assert.Equal({"   7 ", "  42 ", " 123 ", "1234 "}, {f.GetNumber(7), f.GetNumber(42), f.GetNumber(123), f.GetNumber(1234)})
