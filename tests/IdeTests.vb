@@ -9,12 +9,11 @@ Public Class IdeTests
         Return Shown(Of DotNET_IDE.Form1)()
     End Function
 
-    ''' <summary>Writes a source file into a new folder of its own.</summary>
+    ''' <summary>Writes a source file into a new folder of its own, which becomes the current one.</summary>
     Private Shared Function Source(ByVal name As String, ByVal text As String) As String
-        Dim folder As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())
-        Directory.CreateDirectory(folder)
-        File.WriteAllText(Path.Combine(folder, name), text)
-        Return Path.Combine(folder, name)
+        Dim file As String = Path.Combine(NewFolder(), name)
+        IO.File.WriteAllText(file, text)
+        Return file
     End Function
 
     <Fact>
@@ -51,7 +50,6 @@ Public Class IdeTests
     <Fact>
     Public Sub CompilesAndRunsVisualBasicWithTheParameters()
         Dim f = Started()
-        Dim folder As String = NewFolder()
         f.TextBoxSource.Text = Source("Hello.vb", "Module Hello" & vbLf & "Sub Main()" & vbLf & "Console.WriteLine(""Hello "" & Command())" & vbLf & "IO.File.WriteAllText(""Hello.txt"", Command())" & vbLf & "End Sub" & vbLf & "End Module")
         f.ButtonComp.PerformClick()
         Assert.StartsWith("vbc", f.TextBoxCmdMonitor.Text)
@@ -61,10 +59,10 @@ Public Class IdeTests
         f.ButtonRun.PerformClick()
         Assert.Contains("Hello a b" & vbLf, f.TextBoxCmdMonitor.Text)
         Assert.EndsWith("==> ExitCode: 0", f.TextBoxCmdMonitor.Text)
-        File.Delete(Path.Combine(folder, "Hello.txt"))
+        File.Delete(Path.ChangeExtension(f.TextBoxSource.Text, ".txt"))
         f.CheckBoxCon.Checked = True
         f.ButtonRun.PerformClick()
-        Assert.True(WaitFor(Path.Combine(folder, "Hello.txt")))
+        Assert.True(WaitFor(Path.ChangeExtension(f.TextBoxSource.Text, ".txt")))
         Assert.Equal("""" & f.TextBoxRunCmd.Text & """ a b", f.TextBoxCmdMonitor.Text)
     End Sub
 
@@ -129,9 +127,9 @@ Public Class IdeTests
     <Fact>
     Public Sub EditAndViewHandTheEditorTheSourceAndItsListing()
         Dim f = Started()
-        Dim folder As String = NewFolder()
         f.Editor.Text = "ln"
         f.TextBoxSource.Text = Source("Lines.vb", String.Join(vbLf, Enumerable.Range(1, 10).Select(Function(i) "' line " & i)))
+        Dim folder As String = NewFolder()
         f.ButtonEdit.PerformClick()
         Assert.True(WaitFor(Path.Combine(folder, "Lines.vb")))
         f.ButtonView.PerformClick()
