@@ -50,7 +50,7 @@ Public Class IdeTests
     <Fact>
     Public Sub CompilesAndRunsVisualBasicWithTheParameters()
         Dim f = Started()
-        f.TextBoxSource.Text = Source("Hello.vb", "Module Hello" & vbLf & "Sub Main()" & vbLf & "Console.WriteLine(""Hello "" & Command())" & vbLf & "IO.File.WriteAllText(""Hello.txt"", Command())" & vbLf & "End Sub" & vbLf & "End Module")
+        f.TextBoxSource.Text = Source("Hello.vb", "Module Hello" & vbLf & "Sub Main()" & vbLf & "Console.WriteLine(""Hello "" & Command())" & vbLf & "Console.Write(New String(""-""c, 100000))" & vbLf & "IO.File.WriteAllText(""Hello.txt"", Command())" & vbLf & "End Sub" & vbLf & "End Module")
         f.ButtonComp.PerformClick()
         Assert.StartsWith("vbc", f.TextBoxCmdMonitor.Text)
         Assert.EndsWith(vbCrLf & "Ready " & vbCrLf, f.TextBoxCmdMonitor.Text)
@@ -103,11 +103,12 @@ Public Class IdeTests
     <Fact>
     Public Sub CompileErrorsAndAHangingCompilerAreReported()
         Dim f = Started()
-        f.TextBoxSource.Text = Source("Bad.vb", "Module Bad" & vbLf & "Sub Main(" & vbLf & "End Module")
+        f.TextBoxSource.Text = Source("Bad.vb", "Module Bad" & vbLf & "Sub Main()" & vbLf & String.Concat(Enumerable.Repeat("x()" & vbLf, 1000)) & "End Sub" & vbLf & "End Module")
         f.ButtonComp.PerformClick()
-        Assert.Contains("error BC", f.TextBoxCmdMonitor.Text)
+        Assert.Contains("Bad.vb(1002) : error BC30451", f.TextBoxCmdMonitor.Text)
         Assert.EndsWith("Ready - ### Errors found :-( ###" & vbCrLf, f.TextBoxCmdMonitor.Text)
-        f.vbc.Text = "yes"
+        ' xargs waits for the end of its input, which never comes: a compiler that hangs.
+        f.vbc.Text = "xargs"
         f.ButtonComp.PerformClick()
         Assert.Contains("### -> Compiler hungs -> killed by DotNET-IDE ###", f.TextBoxCmdMonitor.Text)
     End Sub

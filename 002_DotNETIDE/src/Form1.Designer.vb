@@ -435,8 +435,8 @@ Partial Class Form1
         '
         'CheckBoxForm
         '
-        Me.CheckBoxForm.Checked = CType(appReader.GetValue("CheckBoxForm.Checked", GetType(System.Boolean)), Boolean)
         Me.CheckBoxForm.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.CheckBoxForm.Checked = CType(appReader.GetValue("CheckBoxForm.Checked", GetType(System.Boolean)), Boolean)
         Me.CheckBoxForm.Location = New System.Drawing.Point(368, 56)
         Me.CheckBoxForm.Name = "CheckBoxForm"
         Me.CheckBoxForm.Size = New System.Drawing.Size(72, 16)

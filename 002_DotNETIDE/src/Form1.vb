@@ -235,6 +235,7 @@ Public Class Form1
                         .RedirectStandardOutput = True
                     End With
                     .Start()
+                    Dim output As Threading.Tasks.Task(Of String) = .StandardOutput.ReadToEndAsync()
                     ' Standard input is redirected, so a compiler that stops for keyboard input
                     ' gets this line instead of waiting until the five-second kill below.
                     .StandardInput.WriteLine("Exit") ' in case compiler hungs -> keyboard input 
@@ -243,9 +244,9 @@ Public Class Form1
                         .Kill()
                         Me.TextBoxCmdMonitor.AppendText("### -> Compiler hungs -> killed by DotNET-IDE ###" + vbCrLf)
                     End If
-                    ' Output is read only after the compiler has ended or been killed, so the
-                    ' monitor shows it all at once, after the banner line.
-                    Me.TextBoxCmdMonitor.AppendText(vbCrLf + .StandardOutput.ReadToEnd + vbCrLf)
+                    ' Output is read while the compiler runs, so a full pipe cannot stall it, and
+                    ' the monitor shows it all at once, after the banner line.
+                    Me.TextBoxCmdMonitor.AppendText(vbCrLf + output.Result + vbCrLf)
                     If .ExitCode = 0 Then
                         Me.TextBoxCmdMonitor.AppendText("Ready " + vbCrLf)
                     Else
@@ -292,12 +293,13 @@ Public Class Form1
                         .RedirectStandardOutput = True
                     End With
                     .Start()
+                    Dim output As Threading.Tasks.Task(Of String) = .StandardOutput.ReadToEndAsync()
                     ' This polls every 200 ms on the UI thread, so the form does not respond until
-                    ' the started program exits. Its output is read only after that.
+                    ' the started program exits. Its output, read meanwhile, is shown after that.
                     While .HasExited = False
                         System.Threading.Thread.Sleep(200)
                     End While
-                    Me.TextBoxCmdMonitor.AppendText(vbCrLf + .StandardOutput.ReadToEnd() + vbCrLf + vbCrLf + "==> ExitCode: " + CStr(.ExitCode))
+                    Me.TextBoxCmdMonitor.AppendText(vbCrLf + output.Result + vbCrLf + vbCrLf + "==> ExitCode: " + CStr(.ExitCode))
                 End With
             End If
         Catch err As Exception
@@ -323,7 +325,7 @@ Public Class Form1
 
         If IO.File.Exists(path) = True Then
             Try
-                FileOpen = New IO.FileStream(path, IO.FileMode.Open) 'open source
+                FileOpen = New IO.FileStream(path, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite) 'open source
                 Reader = New IO.StreamReader(FileOpen)
                 temppath = IO.Path.GetTempFileName() 'create temp.name
                 FileSave = New IO.FileStream(temppath, IO.FileMode.Create) 'write to temp.Datei

@@ -27,7 +27,9 @@ Public Class Form1
             idx = 0
             ButtonDown.Enabled = False
         End If
+        Dim old As Image = PictureBox1.Image
         PictureBox1.Image = GetBmp(Tools.GetPath() & file(idx))
+        If old IsNot Nothing Then old.Dispose()
         ButtonUp.Enabled = True
     End Sub
 
@@ -38,7 +40,9 @@ Public Class Form1
             idx = file.Length - 1
             ButtonUp.Enabled = False
         End If
+        Dim old As Image = PictureBox1.Image
         PictureBox1.Image = GetBmp(Tools.GetPath() & file(idx))
+        If old IsNot Nothing Then old.Dispose()
         ButtonDown.Enabled = True
     End Sub
 
