@@ -1,13 +1,12 @@
 Public Class Tools
 
     Public Shared Function GetPath() As String
-        Dim dll = System.Reflection.Assembly.GetExecutingAssembly
-        Dim module1 As System.Reflection.Module = dll.GetModules()(0)
-        Dim len = module1.Name.Length
-        Dim str = module1.FullyQualifiedName
+        Dim mainModule As System.Reflection.Module = System.Reflection.Assembly.GetExecutingAssembly.GetModules()(0)
+        Dim nameLength = mainModule.Name.Length
+        Dim path = mainModule.FullyQualifiedName
         ' Strips the module file name, leaving the folder with its trailing separator.
-        str = str.Remove(str.Length - len, len)
-        Return str
+        path = path.Remove(path.Length - nameLength, nameLength)
+        Return path
     End Function
 
 End Class
