@@ -34,14 +34,14 @@ Public Class Form1
     ''' </summary>
     Public Shared Function GetPath() As String
         ' Anwendungsverzeichnis feststellen
-        Dim module_name As System.Reflection.Module
+        Dim main_module As System.Reflection.Module
         Dim module_name_length As Integer
         Dim module_file_name As String
 
         ' InstallPath  ermitteln
-        module_name = System.Reflection.Assembly.GetExecutingAssembly().GetModules()(0)
-        module_name_length = module_name.Name.Length
-        module_file_name = module_name.FullyQualifiedName
+        main_module = System.Reflection.Assembly.GetExecutingAssembly().GetModules()(0)
+        module_name_length = main_module.Name.Length
+        module_file_name = main_module.FullyQualifiedName
 
         ' Modulnamen entfernen
         module_file_name = module_file_name.Remove(module_file_name.Length - module_name_length, module_name_length)
