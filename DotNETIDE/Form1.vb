@@ -404,7 +404,7 @@ Public Class Form1
     End Sub
 
     Private Sub TextBoxSource_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxSource.TextChanged
-        Me.Text = System.IO.Path.GetFileName(TextBoxSource.Text) + " - DotNET-IDE V 2.5 (Freeware by Jane Doe)"
+        Me.Text = System.IO.Path.GetFileName(TextBoxSource.Text) + " -" + Title
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
