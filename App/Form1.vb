@@ -1,7 +1,7 @@
 Public Class Form1
 
-    Private Dim file() As String = {"Blume.jpg", "Blume1.jpg", "Blume2.jpg", "Blume3.jpg", "Abend.jpg"}
-    Private Dim idx As Integer = 0
+    Private file() As String = {"Blume.jpg", "Blume1.jpg", "Blume2.jpg", "Blume3.jpg", "Abend.jpg"}
+    Private idx As Integer = 0
 
 
     Public Function GetBmp(ByVal file As String) As Bitmap
